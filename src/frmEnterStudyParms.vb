@@ -113,16 +113,16 @@ Public Class frmEnterStudyParms
         'with the uploaded images, dates, times and location names
         'using the Spread Sheet object
 
-        Dim TemplateFileName = "C:\Users\Public\Documents\COUNTcam\2_Class_Template.xls"
+        Dim TemplateFileName = fnLocalPath("C:\Users\Public\Documents\COUNTcam\2_Class_Template.xls")
 
         ' Index order must match LoadValuesToClassCountComboBox: 0 keeps the 2-class template, 1
         ' picks 3-class, 2 picks 13-class.
         If cmbClassCount.SelectedIndex = 1 Then
             'user wants a 3 class count
-            TemplateFileName = "C:\Users\Public\Documents\COUNTcam\3_Class_Template.xls"
+            TemplateFileName = fnLocalPath("C:\Users\Public\Documents\COUNTcam\3_Class_Template.xls")
         ElseIf cmbClassCount.SelectedIndex = 2 Then
             'user wants a 13 class count
-            TemplateFileName = "C:\Users\Public\Documents\COUNTcam\13_Class_Template.xls"
+            TemplateFileName = fnLocalPath("C:\Users\Public\Documents\COUNTcam\13_Class_Template.xls")
         End If
 
         vaWeeklyTemplate.Visible = False
@@ -230,7 +230,7 @@ Public Class frmEnterStudyParms
         Else
             System.IO.Directory.CreateDirectory(sMiddlePath)
         End If
-        sFinalPath = sMiddlePath & "\" & SP.IntersectionName
+        sFinalPath = sMiddlePath & IO.Path.DirectorySeparatorChar & SP.IntersectionName
 
         ' Ensure this path has a trailing slash,
         ' then check if the final path exists and if not create it 

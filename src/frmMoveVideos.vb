@@ -129,13 +129,13 @@ End Sub
 
 Private Sub ChangeTopOfTreeFolder()
     With Me.diaComputerVideoPath
-        .SelectedPath = "C:\"
+        .SelectedPath = fnLocalPath("C:\")
         If .ShowDialog = DialogResult.OK Then
             Dim tpath As String = .SelectedPath
             Dim ln As Short = CShort(Len(tpath))
-            'Make sure path ends with "\"
-            If (Mid(tpath, ln, 1) <> "\") Then
-                tpath = tpath & "\"
+            'Make sure path ends with the separator
+            If (Mid(tpath, ln, 1) <> IO.Path.DirectorySeparatorChar) Then
+                tpath = tpath & IO.Path.DirectorySeparatorChar
             End If
             gsCurTopOfTreeFolder = tpath
             LoadComputerVideoFileTree()
@@ -154,11 +154,11 @@ Private Sub FindCameras()
     For Each drv In My.Computer.FileSystem.Drives
         If drv.IsReady Then
             If drv.DriveType = DriveType.Removable Then
-                sVideoDir = drv.Name & "\DV\Movie\"
+                sVideoDir = fnLocalPath(drv.Name & "\DV\Movie\")
                 If Directory.Exists(sVideoDir) Then
                     ' Stored paths end with a backslash because MoveFiles and the grids append
                     ' file names directly to them.
-                    cam(iCam) = drv.Name & "DV\Movie\"
+                    cam(iCam) = fnLocalPath(drv.Name & "DV\Movie\")
                     iCam += CShort(1)
                 End If
             End If
@@ -425,7 +425,7 @@ Private Sub fldrView1_AfterLabelEdit(ByVal sender As Object, ByVal e As LogicNP.
     Dim sOldPathNoBackSlash As String = fnStripTrailingSlash(sOldPath)
     Dim sOldParentPath As String = IO.Directory.GetParent(sOldPathNoBackSlash).FullName
     ' The renamed folder's path is rebuilt from the parent of the current path plus the new label.
-    Dim sNewPath As String = sOldParentPath & "\" & tNewLabel & "\"
+    Dim sNewPath As String = sOldParentPath & IO.Path.DirectorySeparatorChar & tNewLabel & IO.Path.DirectorySeparatorChar
     If (Not IO.Directory.Exists(sNewPath)) Then
         '--- COUNTcam is not going to create empty folders.
         '--- User must copy video files to folder created by user in File Manager. After that, user can name the new folder in COUNT

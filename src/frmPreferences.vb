@@ -215,8 +215,8 @@ Public Class frmPreferences
             Dim iLen As Int16 = Len(sTemp)
             ' Mid reads the last character, so "C:\Videos" becomes "C:\Videos\" while a root such
             ' as "C:\" is left as is.
-            If Microsoft.VisualBasic.Mid(sTemp, iLen, 1) <> "\" Then
-                sTemp = sTemp & "\"
+            If Microsoft.VisualBasic.Mid(sTemp, iLen, 1) <> IO.Path.DirectorySeparatorChar Then
+                sTemp = sTemp & IO.Path.DirectorySeparatorChar
 
             End If
 

@@ -85,15 +85,15 @@ Public Class frmProcessVideosOnCameras
             If drive.IsReady = True Then
                 If drive.DriveType = IO.DriveType.Removable Then
                     If drive.VolumeLabel <> "" Then
-                        CameraPath = drive.Name & drive.VolumeLabel & "\DV\Movie\"
+                        CameraPath = fnLocalPath(drive.Name & drive.VolumeLabel & "\DV\Movie\")
                     Else
-                        CameraPath = drive.Name & "\DV\Movie\"
+                        CameraPath = fnLocalPath(drive.Name & "\DV\Movie\")
                     End If
                     ' Only ready, removable drives with a DV\Movie folder count as cameras. They
                     ' are numbered from 1 in drive enumeration order.
-                    If System.IO.Directory.Exists(drive.Name & "\DV\Movie\") Then
+                    If System.IO.Directory.Exists(fnLocalPath(drive.Name & "\DV\Movie\")) Then
                         SP.CameraVolumeLabel(CN) = drive.Name & drive.VolumeLabel
-                        SP.CameraFullPath(CN) = drive.Name & "\DV\Movie\"
+                        SP.CameraFullPath(CN) = fnLocalPath(drive.Name & "\DV\Movie\")
                         CN = CShort(CN + 1)
                     End If
                 End If

@@ -106,11 +106,12 @@ Public Class frmSelectVideos
 
         'treeview should only be for the selected camera
         If gsCurTopOfTreeFolder = "" Then
-            gsCurTopOfTreeFolder = "C:\Users\Public\Documents\COUNTcam"
+            gsCurTopOfTreeFolder = fnLocalPath("C:\Users\Public\Documents\COUNTcam")
         End If
         TreeView1.Nodes.Clear()
         ' The root text is a full path without a trailing slash, so a child's FullPath joins it
-        ' with "\" into an absolute folder path.
+        ' with the system's separator into an absolute folder path.
+        TreeView1.PathSeparator = IO.Path.DirectorySeparatorChar
         mainNode = TreeView1.Nodes.Add(fnStripTrailingSlash(gsCurTopOfTreeFolder))
         gCurDataFileNode = mainNode
         PopulateTreeView(gsCurTopOfTreeFolder, TreeView1.Nodes(0))
@@ -169,13 +170,13 @@ Public Class frmSelectVideos
     End Sub
 
     Private Sub ChangeTopOfTreeFolder()
-        diaVideoStudyPath.SelectedPath = "C:\"
+        diaVideoStudyPath.SelectedPath = fnLocalPath("C:\")
         If diaVideoStudyPath.ShowDialog = Windows.Forms.DialogResult.OK Then
             Dim sNewFullPath As String = diaVideoStudyPath.SelectedPath
             Dim iLen As Int16 = Len(sNewFullPath)
             ' The check is needed because a drive root such as "C:\" already ends in a slash.
-            If Mid(sNewFullPath, iLen, 1) <> "\" Then
-                sNewFullPath = sNewFullPath & "\"
+            If Mid(sNewFullPath, iLen, 1) <> IO.Path.DirectorySeparatorChar Then
+                sNewFullPath = sNewFullPath & IO.Path.DirectorySeparatorChar
             End If
             gsCurTopOfTreeFolder = sNewFullPath
             LoadTree()

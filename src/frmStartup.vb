@@ -86,18 +86,18 @@ Public Class frmStartup
         ' On a 32-bit system only the (x86) path is tried. On 64-bit, Program Files is tried first
         ' and then (x86).
         If gbOSIs64Bit = False Then
-            TestFilePath = "C:\Program Files (x86)\VideoLAN\VLC\vlc.exe"
+            TestFilePath = fnLocalPath("C:\Program Files (x86)\VideoLAN\VLC\vlc.exe")
             If File.Exists(TestFilePath) Then
                 Return True
             Else
                 Return False
             End If
         Else
-            TestFilePath = "C:\Program Files\VideoLAN\VLC\vlc.exe"
+            TestFilePath = fnLocalPath("C:\Program Files\VideoLAN\VLC\vlc.exe")
             If File.Exists(TestFilePath) Then
                 Return True
             Else
-                TestFilePath = "C:\Program Files (x86)\VideoLAN\VLC\vlc.exe"
+                TestFilePath = fnLocalPath("C:\Program Files (x86)\VideoLAN\VLC\vlc.exe")
                 If File.Exists(TestFilePath) Then
                     Return True
                 Else

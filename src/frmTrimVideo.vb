@@ -51,6 +51,7 @@ Public Class frmTrimVideo
 
         If gsCurTopOfTreeFolder = "" Then gsCurTopOfTreeFolder = SYS.LocalVideoFilePath
         TreeView1.Nodes.Clear()
+        TreeView1.PathSeparator = IO.Path.DirectorySeparatorChar
         RootNode = TreeView1.Nodes.Add(fnStripTrailingSlash(gsCurTopOfTreeFolder))
         gCurDataFileNode = RootNode
         PopulateTreeView(gsCurTopOfTreeFolder, TreeView1.Nodes(0))
@@ -113,12 +114,12 @@ Public Class frmTrimVideo
     Private Sub ChangeTopOfTreeFolder()
         '***** Ask user what top-level folder they want to use as default (should have sub-folders
         '***** in in yyyy-MM-dd format in the lowest folder).
-        diaVideoStudyPath.SelectedPath = "C:\"
+        diaVideoStudyPath.SelectedPath = fnLocalPath("C:\")
         If diaVideoStudyPath.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
             Dim sNewTopOfTreeFolder As String = diaVideoStudyPath.SelectedPath
             Dim sLen As Short = Len(sNewTopOfTreeFolder)
-            ' Adds a trailing backslash; LoadTree strips it again for the root node text.
-            If Mid(sNewTopOfTreeFolder, sLen, 1) <> "\" Then sNewTopOfTreeFolder = sNewTopOfTreeFolder & "\"
+            ' Adds a trailing separator; LoadTree strips it again for the root node text.
+            If Mid(sNewTopOfTreeFolder, sLen, 1) <> IO.Path.DirectorySeparatorChar Then sNewTopOfTreeFolder = sNewTopOfTreeFolder & IO.Path.DirectorySeparatorChar
             gsCurTopOfTreeFolder = sNewTopOfTreeFolder
             LoadTree()
         End If
@@ -472,7 +473,7 @@ Public Class frmTrimVideo
 
             Me.Cursor = Cursors.WaitCursor
             Dim process As New Process
-            process.StartInfo.FileName = (sDirectoryPath & "\ffmpeg.exe")
+            process.StartInfo.FileName = fnLocalPath(sDirectoryPath & "\ffmpeg.exe")
             process.StartInfo.Arguments = (GeneratedVidCmdStr)
             ' UseShellExecute must be False for RedirectStandardError to work.
             process.StartInfo.UseShellExecute = False
@@ -484,7 +485,7 @@ Public Class frmTrimVideo
             Dim sDebugLogFile As String
             ' Logging is switched on by clicking lblStatus, which turns salmon while it is on.
             If gbLogOutput Then
-                sDebugLogFile = Path.GetDirectoryName(VideoOutputPath) & "\"
+                sDebugLogFile = Path.GetDirectoryName(VideoOutputPath) & IO.Path.DirectorySeparatorChar
                 Dim sTmp As String = Path.GetFileName(VideoOutputPath)
                 sTmp = fnFileName(sTmp) & ".log"
                 sDebugLogFile = sDebugLogFile & sTmp

@@ -119,6 +119,7 @@ Module modMain
         Next
 
         CheckScreenResolution()
+        GetOSInfo()
         ReadSystemSettings()
 
         frmStartup.ShowDialog()
@@ -154,7 +155,7 @@ Module modMain
             ' Any failure in this block, whether a missing file, a short file or a value that will
             ' not convert, drops to the defaults below and rewrites the file, so unreadable
             ' settings are replaced rather than reported.
-            sPath = "C:\Users\Public\Documents\COUNTcam\COUNTcam.bin"
+            sPath = fnLocalPath("C:\Users\Public\Documents\COUNTcam\COUNTcam.bin")
             Dim fs As New FileStream(sPath, FileMode.Open)
             Dim sr As New StreamReader(fs)
             ' Values are read one per line in exactly the order SaveSystemSettings writes them;
@@ -184,7 +185,7 @@ Module modMain
         Catch
             '** file does not exist
             '** create folders if needed
-            sPath = "C:\Users\Public\Documents\COUNTcam\"
+            sPath = fnLocalPath("C:\Users\Public\Documents\COUNTcam\")
             If Not Directory.Exists(sPath) Then
                 Directory.CreateDirectory(sPath)
             End If
@@ -196,8 +197,8 @@ Module modMain
             End If
 
             '** populate system defaults parms
-            SYS.TopOfTreePath = "C:\Users\Public\Documents\COUNTcam\"
-            SYS.LocalVideoFilePath = "C:\Users\Public\Documents\COUNTcam\Videos\"
+            SYS.TopOfTreePath = fnLocalPath("C:\Users\Public\Documents\COUNTcam\")
+            SYS.LocalVideoFilePath = fnLocalPath("C:\Users\Public\Documents\COUNTcam\Videos\")
             SYS.StartLatitude = 28.04
             SYS.StartLongitude = -82.4
             SYS.StartZoom = 10
@@ -220,7 +221,7 @@ Module modMain
 
     Public Sub SaveSystemSettings()
         Dim sPath As String
-        sPath = "C:\Users\Public\Documents\COUNTcam\COUNTcam.bin"
+        sPath = fnLocalPath("C:\Users\Public\Documents\COUNTcam\COUNTcam.bin")
         If File.Exists(sPath) Then
             ' Deleting first means the stream starts empty; otherwise a shorter new file would
             ' keep stale trailing text from the old one.
@@ -307,7 +308,7 @@ Module modMain
     End Function
 
     ''' <summary>
-    ''' Returns the parent folder with a trailing backslash: "C:\a\b.mp4" gives "C:\a\". A root path
+    ''' Returns the parent folder with a trailing separator: "C:\a\b.mp4" gives "C:\a\". A root path
     ''' has no parent and throws.
     ''' </summary>
     Function fnPathName(ByVal sFN As String) As String
@@ -319,8 +320,8 @@ Module modMain
 
         Dim sT As String
         sT = Mid(fnPathName, iLen, 1)
-        If sT <> "\" Then
-            fnPathName = fnPathName & "\"
+        If sT <> IO.Path.DirectorySeparatorChar Then
+            fnPathName = fnPathName & IO.Path.DirectorySeparatorChar
         End If
 
     End Function
@@ -568,7 +569,7 @@ Module modMain
         Dim iLen As Short
         iLen = Len(sPath)
         ' An empty path throws here, because Mid needs a start of at least 1.
-        If Mid(sPath, iLen, 1) = "\" Then
+        If Mid(sPath, iLen, 1) = IO.Path.DirectorySeparatorChar Then
             fnStripTrailingSlash = Mid(sPath, 1, iLen - 1)
         Else
             fnStripTrailingSlash = sPath
@@ -580,9 +581,9 @@ Module modMain
         Dim di As DirectoryInfo, iLen As Short
         iLen = Len(sF)
         If iLen > 0 Then
-            ' Only one trailing backslash is removed, so DirectoryInfo.Name returns the last
+            ' Only one trailing separator is removed, so DirectoryInfo.Name returns the last
             ' folder rather than an empty name.
-            If Mid(sF, iLen, 1) = "\" Then
+            If Mid(sF, iLen, 1) = IO.Path.DirectorySeparatorChar Then
                 sF = Mid(sF, 1, iLen - 1)
             End If
             di = New DirectoryInfo(sF)
@@ -598,17 +599,25 @@ Module modMain
         Dim iLen As Short
         iLen = Len(sPath)
         ' As in fnStripTrailingSlash, an empty path throws on Mid.
-        If Not Mid(sPath, iLen, 1) = "\" Then
-            fnCheckForTrailingSlash = sPath & "\"
+        If Not Mid(sPath, iLen, 1) = IO.Path.DirectorySeparatorChar Then
+            fnCheckForTrailingSlash = sPath & IO.Path.DirectorySeparatorChar
         Else
             fnCheckForTrailingSlash = sPath
         End If
 
     End Function
 
+    ''' <summary>
+    ''' Turns the "\" of a fixed Windows path into the system's separator; on Linux "C:\a\b" becomes
+    ''' "C:/a/b", a path relative to the folder the program starts in.
+    ''' </summary>
+    Public Function fnLocalPath(ByVal sPath As String) As String
+        Return sPath.Replace("\"c, IO.Path.DirectorySeparatorChar)
+    End Function
+
     Public Function fnShortenedPathName(ByVal sFullPath As String) As String
         Dim sToRemove As String, iLen As Short, iPos As Short
-        sToRemove = "C:\Users\Public\Documents\"
+        sToRemove = fnLocalPath("C:\Users\Public\Documents\")
         iLen = Len(sFullPath)
         ' InStr returns 0 when there is no match, which leaves iPos equal to the prefix length, so
         ' the test below detects a match. Matching is case-sensitive and may occur anywhere in the
@@ -616,7 +625,7 @@ Module modMain
         iPos = InStr(sFullPath, sToRemove) + Len(sToRemove)
         If iPos > Len(sToRemove) Then
             ' "C:\Users\Public\Documents\COUNTcam\Videos\a.mp4" gives "...\COUNTcam\Videos\a.mp4".
-            fnShortenedPathName = "...\" & Mid(sFullPath, iPos, (iLen - iPos) + 1)
+            fnShortenedPathName = "..." & IO.Path.DirectorySeparatorChar & Mid(sFullPath, iPos, (iLen - iPos) + 1)
         Else
             Return sFullPath
         End If

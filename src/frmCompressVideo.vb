@@ -1,0 +1,3 @@
+Public Class frmCompressVideo
+    Inherits Form
+End Class

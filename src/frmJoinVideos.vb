@@ -1,0 +1,3 @@
+Public Class frmJoinVideos
+    Inherits Form
+End Class

@@ -1,0 +1,3 @@
+Public Class frmSnapVideoImage
+    Inherits Form
+End Class

@@ -1,0 +1,3 @@
+Public Class frmUploadFilesToDropbox
+    Inherits Form
+End Class
