@@ -67,14 +67,14 @@ Public MustInherit Class FormTest
     End Function
 
     ''' <summary>
-    ''' Clicks the button; when the form named sFormName shows (modally, from the click), runs
+    ''' Clicks the button; when a form of the class sFormName shows (modally, from the click), runs
     ''' onShown on it and closes it. Returns whether it showed.
     ''' </summary>
     Public Shared Function ClickAndCatch(btn As Button, sFormName As String, Optional onShown As Action(Of Form) = Nothing) As Boolean
         Dim bShown As Boolean
         Dim T As New Timer With {.Interval = 100}
         AddHandler T.Tick, Sub()
-                               Dim F = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(x) x.Name = sFormName AndAlso x.Visible)
+                               Dim F = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(x) x.GetType().Name = sFormName AndAlso x.Visible)
                                If F Is Nothing Then Exit Sub
                                T.Stop()
                                bShown = True
