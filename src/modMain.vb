@@ -608,11 +608,11 @@ Module modMain
     End Function
 
     ''' <summary>
-    ''' Turns the "\" of a fixed Windows path into the system's separator; on Linux "C:\a\b" becomes
-    ''' "C:/a/b", a path relative to the folder the program starts in.
+    ''' Turns the "\" of a fixed Windows path into the system's separator, as a full path; on Linux
+    ''' "C:\a\b" becomes "C:/a/b" below the folder the program starts in.
     ''' </summary>
     Public Function fnLocalPath(ByVal sPath As String) As String
-        Return sPath.Replace("\"c, IO.Path.DirectorySeparatorChar)
+        Return IO.Path.GetFullPath(sPath.Replace("\"c, IO.Path.DirectorySeparatorChar))
     End Function
 
     Public Function fnShortenedPathName(ByVal sFullPath As String) As String

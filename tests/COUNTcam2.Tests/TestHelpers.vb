@@ -54,7 +54,7 @@ Public MustInherit Class FormTest
 
     ''' <summary>Makes a test video of the given seconds with Debian's ffmpeg.</summary>
     Public Shared Sub MakeVideo(sFile As String, iSeconds As Integer)
-        Dim P = Process.Start(New ProcessStartInfo("ffmpeg", "-loglevel error -y -f lavfi -i testsrc=duration=" & iSeconds & ":size=320x240:rate=10 """ & sFile & """") With {.UseShellExecute = False})
+        Dim P = Process.Start(New ProcessStartInfo("ffmpeg", "-loglevel error -y -f lavfi -i testsrc=duration=" & iSeconds & ":size=320x240:rate=10 -g 10 """ & sFile & """") With {.UseShellExecute = False})
         P.WaitForExit()
     End Sub
 
