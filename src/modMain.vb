@@ -633,6 +633,25 @@ Module modMain
     End Function
 
 
+    ''' <summary>
+    ''' Runs the ffmpeg.exe beside the program with the arguments and waits for it, keeping the
+    ''' windows painted; True when ffmpeg ends without an error.
+    ''' </summary>
+    Public Function fnRunFFMPEG(ByVal sArguments As String) As Boolean
+        Dim process As New Process
+        process.StartInfo.FileName = fnLocalPath(My.Application.Info.DirectoryPath & "\ffmpeg.exe")
+        process.StartInfo.Arguments = "-hide_banner -loglevel error " & sArguments
+        process.StartInfo.UseShellExecute = False
+        process.StartInfo.CreateNoWindow = True
+        process.Start()
+        While Not process.HasExited
+            Application.DoEvents()
+            Threading.Thread.Sleep(50)
+        End While
+        fnRunFFMPEG = (process.ExitCode = 0)
+        process.Dispose()
+    End Function
+
     Public Function fnGetDuration(ByVal MovieFullPath As String) As Integer
 
         Dim sDur As String, iDur As Integer

@@ -71,13 +71,13 @@ Public MustInherit Class FormTest
     ''' onShown on it and closes it. Returns whether it showed.
     ''' </summary>
     Public Shared Function ClickAndCatch(btn As Button, sFormName As String, Optional onShown As Action(Of Form) = Nothing) As Boolean
-        Dim bShown As Boolean
+        Dim Shown As Form = Nothing
         Dim T As New Timer With {.Interval = 100}
         AddHandler T.Tick, Sub()
                                Dim F = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(x) x.GetType().Name = sFormName AndAlso x.Visible)
                                If F Is Nothing Then Exit Sub
                                T.Stop()
-                               bShown = True
+                               Shown = F
                                If onShown IsNot Nothing Then onShown(F)
                                F.Close()
                            End Sub
@@ -85,6 +85,8 @@ Public MustInherit Class FormTest
         btn.PerformClick()
         T.Stop()
         T.Dispose()
-        Return bShown
+        ' A closed modal form is only hidden: disposed here so that its timers stop.
+        If Shown IsNot Nothing Then Shown.Dispose()
+        Return Shown IsNot Nothing
     End Function
 End Class
