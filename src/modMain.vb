@@ -652,6 +652,37 @@ Module modMain
         process.Dispose()
     End Function
 
+    ''' <summary>
+    ''' Uploads the file to Dropbox at /AccountID/file name with the access token, in an upload
+    ''' session: started, appended in chunks of DropboxChunkSize MB and finished with the last chunk.
+    ''' Returns whether it worked.
+    ''' </summary>
+    Public Function fnUploadFileToDropbox(ByVal sFile As String) As Boolean
+        Dim iChunkSize As Integer = SYS.DropboxChunkSize * 1024 * 1024
+        Dim Chunk(iChunkSize - 1) As Byte
+        Dim iRead As Integer
+        Dim lOffset As Long = 0
+        Try
+            Using dbx As New Dropbox.Api.DropboxClient(SYS.DropboxAccessToken)
+                Using fs As New FileStream(sFile, FileMode.Open, FileAccess.Read)
+                    Dim sSessionId As String = dbx.Files.UploadSessionStartAsync(body:=New MemoryStream()).Result.SessionId
+                    Do
+                        iRead = fs.Read(Chunk, 0, iChunkSize)
+                        ' The last chunk goes with the finish below.
+                        If fs.Position >= fs.Length Then Exit Do
+                        dbx.Files.UploadSessionAppendV2Async(New Dropbox.Api.Files.UploadSessionCursor(sSessionId, lOffset), body:=New MemoryStream(Chunk, 0, iRead)).Wait()
+                        lOffset += iRead
+                    Loop
+                    Dim Commit As New Dropbox.Api.Files.CommitInfo("/" & SYS.AccountID & "/" & Path.GetFileName(sFile))
+                    dbx.Files.UploadSessionFinishAsync(New Dropbox.Api.Files.UploadSessionCursor(sSessionId, lOffset), Commit, body:=New MemoryStream(Chunk, 0, iRead)).Wait()
+                End Using
+            End Using
+            Return True
+        Catch ex As Exception
+            Return False
+        End Try
+    End Function
+
     Public Function fnGetDuration(ByVal MovieFullPath As String) As Integer
 
         Dim sDur As String, iDur As Integer
