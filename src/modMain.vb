@@ -653,6 +653,17 @@ Module modMain
     End Function
 
     ''' <summary>
+    ''' Joins the videos in order into sOutput with ffmpeg, streams copied; True when it worked.
+    ''' </summary>
+    Public Function fnJoinVideos(ByVal sVideos As List(Of String), ByVal sOutput As String) As Boolean
+        Dim sListFile As String = sOutput & ".txt"
+        ' ffmpeg's concat list quotes each name; a quote inside a name is written as '\''.
+        File.WriteAllLines(sListFile, sVideos.Select(Function(s) "file '" & s.Replace("'", "'\''") & "'"))
+        fnJoinVideos = fnRunFFMPEG("-f concat -safe 0 -i " & Chr(34) & sListFile & Chr(34) & " -c copy -y " & Chr(34) & sOutput & Chr(34))
+        File.Delete(sListFile)
+    End Function
+
+    ''' <summary>
     ''' Uploads the file to Dropbox at /AccountID/file name with the access token, in an upload
     ''' session: started, appended in chunks of DropboxChunkSize MB and finished with the last chunk.
     ''' Returns whether it worked.
