@@ -79,7 +79,7 @@ Public MustInherit Class FormTest
                                T.Stop()
                                Shown = F
                                If onShown IsNot Nothing Then onShown(F)
-                               F.Close()
+                               If Not F.IsDisposed Then F.Close()
                            End Sub
         T.Start()
         btn.PerformClick()
