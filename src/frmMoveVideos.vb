@@ -156,7 +156,7 @@ Private Sub FindCameras()
             If drv.DriveType = DriveType.Removable Then
                 sVideoDir = fnLocalPath(drv.Name & "\DV\Movie\")
                 If Directory.Exists(sVideoDir) Then
-                    ' Stored paths end with a backslash because MoveFiles and the grids append
+                    ' Stored paths end with a separator because MoveFiles and the grids append
                     ' file names directly to them.
                     cam(iCam) = fnLocalPath(drv.Name & "DV\Movie\")
                     iCam += CShort(1)
