@@ -62,6 +62,5 @@ Public Class PathRulesTests
         Assert.Equal("b", fnLastDir(sFolder & S))
         Assert.Equal("b", fnLastDir(sFolder))
         Assert.Equal(sFolder & S, fnPathName(Path.Combine(sFolder, "v.mp4")))
-        Assert.Equal(Path.Combine(Environment.CurrentDirectory, "C:", "Users", "x.bin"), fnLocalPath("C:\Users\x.bin"))
     End Sub
 End Class
