@@ -46,16 +46,6 @@ Namespace Dropbox.Api.Files
         End Sub
     End Class
 
-    Public Class FileMetadata
-        Public ReadOnly Property PathDisplay As String
-        Public ReadOnly Property Size As ULong
-
-        Friend Sub New(pathDisplay As String, size As ULong)
-            Me.PathDisplay = pathDisplay
-            Me.Size = size
-        End Sub
-    End Class
-
     Public Class FilesUserRoutes
         Private ReadOnly msRoot As String
 
@@ -91,13 +81,13 @@ Namespace Dropbox.Api.Files
         End Function
 
         ''' <summary>Appends the last chunk and puts the file at the commit's path.</summary>
-        Public Function UploadSessionFinishAsync(cursor As UploadSessionCursor, commit As CommitInfo, Optional body As Stream = Nothing) As Task(Of FileMetadata)
+        Public Function UploadSessionFinishAsync(cursor As UploadSessionCursor, commit As CommitInfo, Optional body As Stream = Nothing) As Task
             AppendChunk(cursor, body)
             Dim sTarget = Path.Combine(msRoot, commit.Path.TrimStart("/"c).Replace("/"c, Path.DirectorySeparatorChar))
             Directory.CreateDirectory(Path.GetDirectoryName(sTarget))
             If File.Exists(sTarget) Then File.Delete(sTarget)
             File.Move(fnSessionFile(cursor.SessionId), sTarget)
-            Return Task.FromResult(New FileMetadata(commit.Path, CULng(New FileInfo(sTarget).Length)))
+            Return Task.FromResult(True)
         End Function
     End Class
 End Namespace
