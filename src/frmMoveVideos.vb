@@ -36,6 +36,8 @@ Private Sub frmMoveVideos_Load(ByVal sender As System.Object, ByVal e As System.
 
     ' set the startup form position
     Me.Show()
+    ' Pumps the quit message that the form closed before this one left, so this modal form stays.
+    Application.DoEvents()
     ' Manual start position is needed so the Location set next is kept.
     Me.StartPosition = FormStartPosition.Manual
     Me.Location = currScreen.Bounds.Location + CType(New Drawing.Point(iLeft, iTop), Drawing.Size)

@@ -17,6 +17,8 @@ Public Class frmProcessVideosOnCameras
         Dim Y As Integer = CInt((ScreenHeight - Height) / 2)
 
         Show()
+        ' Pumps the quit message that the form closed before this one left, so this modal form stays.
+        Application.DoEvents()
 
         StartPosition = FormStartPosition.Manual
         Location = XS.Bounds.Location + New Point(X, Y)

@@ -17,6 +17,8 @@ Public Class frmStartup
         intl = (intw - Me.Width) / 2
         intt = (inth - Me.Height) / 2
         Me.Show()
+        ' Pumps the quit message that the form closed before this one left, so this modal form stays.
+        Application.DoEvents()
         ' Switching to Manual makes the Location set below stick, instead of the designer's
         ' CenterScreen setting.
         Me.StartPosition = FormStartPosition.Manual

@@ -16,4 +16,28 @@ Public Class StartTests
         Assert.Equal("COUNTcam Uploader [Ver 2.0.0] Startup Options", F.Text)
         Assert.Equal("Click one of the buttons to process your videos or run a utility.", F.lblStatus.Text)
     End Sub
+
+    ''' <summary>
+    ''' As the program joins them: Exit on the modal Trim Video screen closes it and opens Startup
+    ''' Options, whose Process Videos on Cameras closes it and opens the camera screen. Each stays shown.
+    ''' </summary>
+    <Fact>
+    Public Sub ScreenOpenedByAClosingScreen_StaysShown()
+        Dim bStartupStayed, bCamerasStayed As Boolean
+        Dim F As New frmTrimVideo
+        Dim T As New Timer With {.Interval = 100}
+        AddHandler T.Tick, Sub()
+                               T.Stop()
+                               bStartupStayed = ClickAndCatch(F.btnExit, "frmStartup", Sub(S)
+                                                                                           bCamerasStayed = ClickAndCatch(CType(S, frmStartup).btnProcessVideosOnCameras, "frmProcessVideosOnCameras", dStaySeconds:=1)
+                                                                                           EndDisposedModalLoop()
+                                                                                       End Sub, 1)
+                               EndDisposedModalLoop()
+                           End Sub
+        T.Start()
+        SP.OrigVideoFileFullPath = SYS.LocalVideoFilePath
+        F.ShowDialog()
+        Assert.True(bStartupStayed)
+        Assert.True(bCamerasStayed)
+    End Sub
 End Class

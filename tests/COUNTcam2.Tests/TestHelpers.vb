@@ -68,14 +68,17 @@ Public MustInherit Class FormTest
 
     ''' <summary>
     ''' Clicks the button; when a form of the class sFormName shows (modally, from the click), runs
-    ''' onShown on it and closes it. Returns whether it showed.
+    ''' onShown on it and closes it. Returns whether it showed (and stayed shown for dStaySeconds).
     ''' </summary>
-    Public Shared Function ClickAndCatch(btn As Button, sFormName As String, Optional onShown As Action(Of Form) = Nothing) As Boolean
+    Public Shared Function ClickAndCatch(btn As Button, sFormName As String, Optional onShown As Action(Of Form) = Nothing, Optional dStaySeconds As Double = 0) As Boolean
         Dim Shown As Form = Nothing
+        Dim dSeen As Date = Date.MaxValue
         Dim T As New Timer With {.Interval = 100}
         AddHandler T.Tick, Sub()
                                Dim F = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(x) x.GetType().Name = sFormName AndAlso x.Visible)
                                If F Is Nothing Then Exit Sub
+                               If dSeen = Date.MaxValue Then dSeen = Now
+                               If Now < dSeen.AddSeconds(dStaySeconds) Then Exit Sub
                                T.Stop()
                                Shown = F
                                If onShown IsNot Nothing Then onShown(F)
@@ -89,4 +92,15 @@ Public MustInherit Class FormTest
         If Shown IsNot Nothing Then Shown.Dispose()
         Return Shown IsNot Nothing
     End Function
+
+    ''' <summary>
+    ''' Under Mono a modal form that closed and disposed itself in its own click handler stays in its
+    ''' ShowDialog until a quit message comes. Mono's XplatUI, which has no public door for it, posts
+    ''' one to a hidden window that lives on, so that the waiting loop takes it.
+    ''' </summary>
+    Public Shared Sub EndDisposedModalLoop()
+        Dim tMsg = GetType(Form).Assembly.GetType("System.Windows.Forms.Msg")
+        Dim mPost = GetType(Form).Assembly.GetType("System.Windows.Forms.XplatUI").GetMethod("PostMessage", Reflection.BindingFlags.Static Or Reflection.BindingFlags.NonPublic, Nothing, {GetType(IntPtr), tMsg, GetType(IntPtr), GetType(IntPtr)}, Nothing)
+        mPost.Invoke(Nothing, {New Form().Handle, [Enum].ToObject(tMsg, &H12), IntPtr.Zero, IntPtr.Zero})
+    End Sub
 End Class
