@@ -1,4 +1,7 @@
 Public Class frmEnterStudyParms
+    ' The camera's folder as the screen came in with it; each Save makes the study folder below it.
+    Private gsStudyBasePath As String
+
     Private Sub frmUploadData_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
         InitParms()
@@ -6,6 +9,7 @@ Public Class frmEnterStudyParms
         LoadValuesToClassCountComboBox()
     End Sub
     Private Sub InitParms()
+        gsStudyBasePath = SP.ComputerVideoFileFullPath(SP.CameraNum)
         ShowStatusMessage(1)
     End Sub
     Private Sub LoadImageToPictureBox()
@@ -52,6 +56,7 @@ Public Class frmEnterStudyParms
         ' fields are bad.
         If iBadFieldCount > 0 Then
             btnSave.BackColor = Color.LightPink
+            ShowStatusMessage(1)
         Else
             btnSave.BackColor = Color.LightGreen
             ShowStatusMessage(2)
@@ -131,13 +136,15 @@ Public Class frmEnterStudyParms
         bGoodSave = vaWeeklyTemplate.OpenExcel(TemplateFileName)
 
         If (bGoodSave = False) Then
-            Stop
+            MsgBox("There was a problem opening the template file " & TemplateFileName & ". Please contact Tech Support.")
+            Exit Sub
         End If
 
         vaWeeklyTemplate.Visible = False 'this will keep it from flashing on the screen and ruining the view
 
-        SP.OrderNumber = txtOrderNumber.Text
-        SP.IntersectionName = txtIntersectionName.Text
+        ' Characters that a file name cannot hold become "_", so each name stays one folder.
+        SP.OrderNumber = String.Join("_", txtOrderNumber.Text.Split(IO.Path.GetInvalidFileNameChars()))
+        SP.IntersectionName = String.Join("_", txtIntersectionName.Text.Split(IO.Path.GetInvalidFileNameChars()))
 
         ' SP.OrderNumber and SP.IntersectionName must be set first, because the folder is named
         ' from them.
@@ -220,7 +227,7 @@ Public Class frmEnterStudyParms
         Dim sCamera1FilePath, sMiddlePath, sFinalPath As String
 
         'Check if the camera path already has a trailing slash, and if not - add one
-        sCamera1FilePath = fnCheckForTrailingSlash(SP.ComputerVideoFileFullPath(SP.CameraNum))
+        sCamera1FilePath = fnCheckForTrailingSlash(gsStudyBasePath)
 
 
         'add a middle path to store the study in it's own folder - if that doesn't exist, create it
@@ -242,7 +249,8 @@ Public Class frmEnterStudyParms
         End If
 
 
-        ' Later reads of this camera's path now get the per-study folder, trailing slash included.
+        ' Later reads of this camera's path now get the per-study folder, trailing slash included;
+        ' a second Save starts again from gsStudyBasePath, so the folders do not nest.
         SP.ComputerVideoFileFullPath(SP.CameraNum) = sFinalPath
         SP.UploadFileName(SP.CameraNum) = SP.OrderNumber & "-" & SP.IntersectionName
     End Sub
@@ -343,6 +351,10 @@ Public Class frmEnterStudyParms
         CheckIfInfoComplete()
     End Sub
 
+    Private Sub txtOrderNumber_TextChanged(sender As Object, e As EventArgs) Handles txtOrderNumber.TextChanged
+        CheckIfInfoComplete()
+    End Sub
+
     Private Sub txtIntersectionName_TextChanged(sender As Object, e As EventArgs) Handles txtIntersectionName.TextChanged
         CheckIfInfoComplete()
     End Sub
@@ -350,22 +362,22 @@ Public Class frmEnterStudyParms
         CheckIfInfoComplete()
     End Sub
 
-    Private Sub txtState_TextChanged(sender As Object, e As EventArgs)
+    Private Sub txtState_TextChanged(sender As Object, e As EventArgs) Handles txtState.TextChanged
         CheckIfInfoComplete()
     End Sub
 
-    Private Sub txtStartDate_TextChanged(sender As Object, e As EventArgs)
+    Private Sub txtStartDate_TextChanged(sender As Object, e As EventArgs) Handles mtxtStartDate.TextChanged
         CheckIfInfoComplete()
     End Sub
-    Private Sub txtStartTime_TextChanged(sender As Object, e As EventArgs)
-        CheckIfInfoComplete()
-    End Sub
-
-    Private Sub txtEndDate_TextChanged(sender As Object, e As EventArgs)
+    Private Sub txtStartTime_TextChanged(sender As Object, e As EventArgs) Handles mtxtStartTime.TextChanged
         CheckIfInfoComplete()
     End Sub
 
-    Private Sub txtEndTime_TextChanged(sender As Object, e As EventArgs)
+    Private Sub txtEndDate_TextChanged(sender As Object, e As EventArgs) Handles mtxtEndDate.TextChanged
+        CheckIfInfoComplete()
+    End Sub
+
+    Private Sub txtEndTime_TextChanged(sender As Object, e As EventArgs) Handles mtxtEndTime.TextChanged
         CheckIfInfoComplete()
     End Sub
 
@@ -484,8 +496,9 @@ Public Class frmEnterStudyParms
 
         iLen = Len(txtOrderNumber.Text)
         sLeft = Mid(txtOrderNumber.Text, 1, 1)
-        ' Empty text gives Mid a length of -1, which raises an error.
-        sNum = Mid(txtOrderNumber.Text, 2, iLen - 1)
+        sNum = Mid(txtOrderNumber.Text, 2)
+        ' Only an order number with digits after its first character can be counted up.
+        If Not IsNumeric(sNum) Then Exit Sub
         ' The rest must convert to a number. "A987654321" becomes "A987654322", and leading zeros
         ' are lost, so "A007" becomes "A8".
         lNum = sNum + 1

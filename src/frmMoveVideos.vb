@@ -169,6 +169,10 @@ Private Sub FindCameras()
     SP.NumCameras = CShort(iCam - 1)
 
     'Show only the cameras that were found
+    cmbCamera1.Items.Clear()
+    cmbCamera2.Items.Clear()
+    cmbCamera3.Items.Clear()
+    cmbCamera4.Items.Clear()
     For iCam = 1 To SP.NumCameras
         cmbCamera1.Items.Add(cam(iCam))
         cmbCamera2.Items.Add(cam(iCam))
@@ -184,11 +188,11 @@ Private Sub FindCameras()
 End Sub
 
 Private Sub ListCameras()
-
-    If SP.NumCameras > 0 Then frCamera1.Visible = True
-    If SP.NumCameras > 1 Then frCamera2.Visible = True
-    If SP.NumCameras > 2 Then frCamera3.Visible = True
-    If SP.NumCameras > 3 Then frCamera4.Visible = True
+    ' A camera no longer found has its frame hidden again.
+    frCamera1.Visible = SP.NumCameras > 0
+    frCamera2.Visible = SP.NumCameras > 1
+    frCamera3.Visible = SP.NumCameras > 2
+    frCamera4.Visible = SP.NumCameras > 3
 End Sub
 
 Private Sub LoadVideoFileNamesToGrids()
@@ -407,7 +411,8 @@ End Sub
 
 Private Sub frmMoveVideos_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyUp
     ' KeyPreview is on, so Enter is seen here from any control on the form.
-    If e.KeyCode = Keys.Enter Then
+    ' No node is selected when the tree's top folder does not hold the local video folder.
+    If e.KeyCode = Keys.Enter AndAlso fldrView1.SelectedNode IsNot Nothing Then
         SP.ComputerVideoFileFullPath(SP.CameraNum) = fnCheckForTrailingSlash(fldrView1.SelectedNode.Path)
         txtCurVideoFolderPath.Text = SP.ComputerVideoFileFullPath(SP.CameraNum)
         LoadCOUNTcamVideosToGrid()
@@ -422,6 +427,8 @@ Private Sub fldrView1_AfterLabelEdit(ByVal sender As Object, ByVal e As LogicNP.
         Exit Sub
     End If
 
+    ' Label is Nothing when the edit is cancelled or the text is left unchanged.
+    If e.Label Is Nothing Then Exit Sub
     Dim tNewLabel = e.Label
     Dim sOldPath As String = SP.ComputerVideoFileFullPath(SP.CameraNum)
     Dim sOldPathNoBackSlash As String = fnStripTrailingSlash(sOldPath)

@@ -160,7 +160,7 @@ Public Class frmPreferences
         Dim sLocalPath As String
         Dim sSourceFile As String
         Dim sDestFile As String
-        Dim n As Int16
+        Dim n As Integer
         Dim sNum As String
 
         '//add trailing slash to local path if needed

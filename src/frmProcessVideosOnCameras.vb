@@ -92,8 +92,8 @@ Public Class frmProcessVideosOnCameras
                         CameraPath = fnLocalPath(drive.Name & "\DV\Movie\")
                     End If
                     ' Only ready, removable drives with a DV\Movie folder count as cameras. They
-                    ' are numbered from 1 in drive enumeration order.
-                    If System.IO.Directory.Exists(fnLocalPath(drive.Name & "\DV\Movie\")) Then
+                    ' are numbered from 1 in drive enumeration order, four at the most.
+                    If CN <= 4 AndAlso System.IO.Directory.Exists(fnLocalPath(drive.Name & "\DV\Movie\")) Then
                         SP.CameraVolumeLabel(CN) = drive.Name & drive.VolumeLabel
                         SP.CameraFullPath(CN) = fnLocalPath(drive.Name & "\DV\Movie\")
                         CN = CShort(CN + 1)
@@ -122,10 +122,11 @@ Public Class frmProcessVideosOnCameras
     End Sub
 
     Private Sub ListCameras()
-        If SP.NumCameras > 0 Then frCamera1.Visible = True
-        If SP.NumCameras > 1 Then frCamera2.Visible = True
-        If SP.NumCameras > 2 Then frCamera3.Visible = True
-        If SP.NumCameras > 3 Then frCamera4.Visible = True
+        ' A camera no longer found has its frame hidden again.
+        frCamera1.Visible = SP.NumCameras > 0
+        frCamera2.Visible = SP.NumCameras > 1
+        frCamera3.Visible = SP.NumCameras > 2
+        frCamera4.Visible = SP.NumCameras > 3
     End Sub
 
     Private Sub LoadVideoFileNamesToGrids()

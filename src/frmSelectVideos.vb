@@ -246,23 +246,26 @@ Public Class frmSelectVideos
         'New folder name has just been entered in treeview
 
         Dim NewFolderName As String
-        ' The new folder is made under the currently selected folder, not under the edited node's
-        ' parent.
+        ' The new folder is made under the currently selected folder, the edited node, which keeps
+        ' its own name; the new folder gets a node of its own below it.
         NewFolderName = SP.OrigVideoFileFullPath & e.Label
         FileIO.FileSystem.CreateDirectory(NewFolderName)
         SP.OrigVideoFileFullPath = NewFolderName
         txtCurVideoFolderPath.Text = SP.OrigVideoFileFullPath
 
         Dim Node As TreeNode
-        Node = e.Node
+        Node = e.Node.Nodes.Add(e.Label)
+        e.CancelEdit = True
         Node.Tag = e.Label
-        ' Text must be set before UpdateTree so FullPath already carries the new name.
         Node.Text = e.Label
-        UpdateTree(Node)
+        ' Selecting the new node points the path, the camera's folder and the grid at the new folder.
+        TreeView1.SelectedNode = Node
     End Sub
 
     Private Sub TreeView1_AfterSelect(sender As Object, e As TreeViewEventArgs) Handles TreeView1.AfterSelect
         If gbDisableEvents Then Exit Sub
+        ' The Access Denied placeholder is no folder, so there is nothing to list.
+        If Not Directory.Exists(e.Node.FullPath) Then Exit Sub
         'Tree view node has been selected...load cammera file array grid
         Dim NewFullPath As String = ""
         UpdateTree(e.Node)

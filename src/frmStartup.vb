@@ -85,10 +85,10 @@ Public Class frmStartup
         'Check if VLC Mediaplayer is installed on this computer.
         'Is it in the C:\Program Files (x86)" folder or the "C:\Program Files (x86) folder?
         Dim TestFilePath As String = ""
-        ' On a 32-bit system only the (x86) path is tried. On 64-bit, Program Files is tried first
-        ' and then (x86).
+        ' A 32-bit system has no (x86) folder, so only Program Files is tried. On 64-bit, Program
+        ' Files is tried first and then (x86).
         If gbOSIs64Bit = False Then
-            TestFilePath = fnLocalPath("C:\Program Files (x86)\VideoLAN\VLC\vlc.exe")
+            TestFilePath = fnLocalPath("C:\Program Files\VideoLAN\VLC\vlc.exe")
             If File.Exists(TestFilePath) Then
                 Return True
             Else

@@ -399,7 +399,7 @@ Public Class frmTrimVideo
             newdt = DateAdd("s", SP.VideoDuration, dt)
 
             mtxtOrigVidEndDate.Text = Format(DateValue(newdt), "MM/dd/yyyy")
-            mtxtOrigVidEndTime.Text = Format(TimeValue(newdt), "HH/mm/ss")
+            mtxtOrigVidEndTime.Text = Format(TimeValue(newdt), "HH:mm:ss")
 
             mtxtTrimmedVidStartDate.Visible = True
             mtxtTrimmedVidStartTime.Visible = True
@@ -415,7 +415,7 @@ Public Class frmTrimVideo
             Dim dt1 As Date
             dt1 = CDate(sDate & " " & sTime)
             mtxtTrimmedVidStartDate.Text = Format(DateValue(dt1), "MM/dd/yyyy")
-            mtxtTrimmedVidStartTime.Text = Format(TimeValue(dt1), "HH/mm/ss")
+            mtxtTrimmedVidStartTime.Text = Format(TimeValue(dt1), "HH:mm:ss")
 
             Dim newdtTrimEnd As Date
             ' The trimmed end starts at trimmed start + gVidLength, so the first proposal covers
@@ -423,7 +423,7 @@ Public Class frmTrimVideo
             newdtTrimEnd = DateAdd("s", gVidLength, dt1)
 
             mtxtTrimmedVidEndDate.Text = Format(DateValue(newdtTrimEnd), "MM/dd/yyyy")
-            mtxtTrimmedVidEndTime.Text = Format(TimeValue(newdtTrimEnd), "HH/mm/ss")
+            mtxtTrimmedVidEndTime.Text = Format(TimeValue(newdtTrimEnd), "HH:mm:ss")
 
             btnTrim.Visible = True
 
@@ -475,12 +475,13 @@ Public Class frmTrimVideo
             Dim process As New Process
             process.StartInfo.FileName = fnLocalPath(sDirectoryPath & "\ffmpeg.exe")
             process.StartInfo.Arguments = (GeneratedVidCmdStr)
-            ' UseShellExecute must be False for RedirectStandardError to work.
+            ' UseShellExecute must be False for RedirectStandardError to work. Only a logged trim
+            ' reads FFmpeg's messages; unread, a redirected stream would fill and stall FFmpeg.
             process.StartInfo.UseShellExecute = False
             process.StartInfo.CreateNoWindow = True
-            process.StartInfo.RedirectStandardError = True
+            process.StartInfo.RedirectStandardError = gbLogOutput
             process.Start()
-            Dim StreamReader As StreamReader = process.StandardError
+            Dim StreamReader As StreamReader = If(gbLogOutput, process.StandardError, Nothing)
             'So we can debug errors in FFmpeg processing, write output to a Log file...
             Dim sDebugLogFile As String
             ' Logging is switched on by clicking lblStatus, which turns salmon while it is on.
@@ -532,6 +533,7 @@ Public Class frmTrimVideo
                 Else
                     ' A timeout or Exit click ends FFmpeg instead of waiting for it.
                     process.Kill()
+                    process.Dispose()
                 End If
             Else
                 'These nr of lines below just keep the app active until 
@@ -560,19 +562,23 @@ Public Class frmTrimVideo
                     process.Dispose()
                 Else
                     process.Kill()
+                    process.Dispose()
                 End If
 
             End If
-            ' Success is judged only by the output file existing.
-            If Not File.Exists(VideoOutputPath) Then
+            ' A finished FFmpeg is judged by the output file existing; the part that a stopped trim
+            ' leaves is not listed.
+            If CreateFileOK And Not File.Exists(VideoOutputPath) Then
                 MsgBox("Problem trimming video. Contact Tech Support for help.")
-            Else
+            ElseIf CreateFileOK Then
                 LoadCOUNTcamVideosToGrid()
             End If
         Else
             MsgBox("Trim Times don't work. Please check.")
         End If
         ShowStatusMessage(9)
+        ' Exit clicked during the trim leaves the screen now that FFmpeg has stopped.
+        If gbExitClicked Then btnExit_Click(btnExit, EventArgs.Empty)
     End Sub
 
     ''' <summary>
@@ -727,27 +733,32 @@ Public Class frmTrimVideo
     End Sub
 
     ''' <summary>
-    ''' Editing a label creates a new folder with that name inside the current folder; the old
-    ''' folder is left as is. The Tag holds only the label, unlike the full paths set in
-    ''' PopulateTreeView.
+    ''' Editing a label creates a new folder with that name inside the current folder, the edited
+    ''' node, which keeps its name; the new folder gets a node below it. The Tag holds only the
+    ''' label, unlike the full paths set in PopulateTreeView.
     ''' </summary>
     Private Sub TreeView1_AfterLabelEdit(sender As Object, e As NodeLabelEditEventArgs) Handles TreeView1.AfterLabelEdit
         If gbDisableEvents = True Then Exit Sub
+        ' Label is Nothing when the edit is cancelled or the text is left unchanged.
+        If e.Label Is Nothing Then Exit Sub
         Dim sValveName As String
         sValveName = SP.OrigVideoFileFullPath & e.Label
         FileIO.FileSystem.CreateDirectory(sValveName)
         SP.OrigVideoFileFullPath = sValveName
         txtCurVideoFolderPath.Text = SP.OrigVideoFileFullPath
-        Dim tmpNode As TreeNode = e.Node
+        Dim tmpNode As TreeNode = e.Node.Nodes.Add(e.Label)
+        e.CancelEdit = True
         tmpNode.Tag = e.Label
         tmpNode.Text = e.Label
-        ' UpdateTree rebuilds SP.OrigVideoFileFullPath from the node's FullPath, replacing the
-        ' value set above.
-        UpdateTree(tmpNode)
+        ' Selecting the new node rebuilds SP.OrigVideoFileFullPath from its FullPath, the folder
+        ' made above, and lists it.
+        TreeView1.SelectedNode = tmpNode
     End Sub
 
     Private Sub TreeView1_AfterSelect(sender As Object, e As TreeViewEventArgs) Handles TreeView1.AfterSelect
         If gbDisableEvents = True Then Exit Sub
+        ' The Access Denied placeholder is no folder, so there is nothing to list.
+        If Not Directory.Exists(e.Node.FullPath) Then Exit Sub
         UpdateTree(e.Node)
         Dim sStudyFullPath1 As String = e.Node.FullPath
         SP.OrigVideoFileFullPath = fnCheckForTrailingSlash(sStudyFullPath1)
@@ -803,11 +814,13 @@ Public Class frmTrimVideo
     End Sub
 
     ''' <summary>
-    ''' Setting the flag first stops a running trim loop. frmStartup is then shown modally from this
-    ''' handler.
+    ''' Setting the flag first stops a running trim loop, which then calls this again once FFmpeg has
+    ''' stopped. frmStartup is then shown modally from this handler.
     ''' </summary>
     Private Sub btnExit_Click(sender As Object, e As EventArgs) Handles btnExit.Click
         gbExitClicked = True
+        ' The wait cursor shows a trim is running.
+        If Me.Cursor = Cursors.WaitCursor Then Exit Sub
         Me.Close()
         Me.Dispose()
         frmStartup.ShowDialog()

@@ -156,8 +156,8 @@ Module modMain
             ' not convert, drops to the defaults below and rewrites the file, so unreadable
             ' settings are replaced rather than reported.
             sPath = fnLocalPath("C:\Users\Public\Documents\COUNTcam\COUNTcam.bin")
-            Dim fs As New FileStream(sPath, FileMode.Open)
-            Dim sr As New StreamReader(fs)
+            ' Using closes the file also when a line fails, so the defaults below can replace it.
+            Using fs As New FileStream(sPath, FileMode.Open), sr As New StreamReader(fs)
             ' Values are read one per line in exactly the order SaveSystemSettings writes them;
             ' adding or moving a field means changing both routines together.
             SYS.TopOfTreePath = sr.ReadLine()
@@ -182,6 +182,7 @@ Module modMain
             fs.Close()
             sr.Dispose()
             fs.Dispose()
+            End Using
         Catch
             '** file does not exist
             '** create folders if needed
@@ -513,7 +514,8 @@ Module modMain
 
         fSTime = DateAndTime.Timer
         fTimer = fSTime + x
-        Do Until DateAndTime.Timer >= fTimer
+        ' After midnight the timer starts again from 0, so a day's seconds are added back.
+        Do Until DateAndTime.Timer + If(DateAndTime.Timer < fSTime, 86400, 0) >= fTimer
         Loop
 
     End Sub

@@ -30,4 +30,19 @@ Public Class MoveVideosTests
         Assert.False(Directory.Exists(Path.Combine(Day1.Path, "New Folder")))
         Assert.Contains("Study 7", F.fldrView1.GetNode(Day1.Path, True).Nodes.Cast(Of TreeNode).Select(Function(n) n.Text))
     End Sub
+
+    <Fact>
+    Public Sub Enter_WithNoFolderSelected_KeepsTheFolder()
+        Dim sOther = fnLocalPath("C:\Program Files\")
+        Dim F As New frmMoveVideos
+        F.Show()
+        Assert.True(WaitFor(Function() F.lblStatus.Text.StartsWith("Plug one or more cameras")))
+        ' As Change Starting Folder In Tree does with a folder that does not hold the local video folder.
+        Dim Flags = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
+        GetType(frmMoveVideos).GetField("gsCurTopOfTreeFolder", Flags).SetValue(F, sOther)
+        GetType(frmMoveVideos).GetMethod("LoadComputerVideoFileTree", Flags).Invoke(F, Nothing)
+        Assert.Null(F.fldrView1.SelectedNode)
+        GetType(Form).GetMethod("OnKeyUp", Flags).Invoke(F, {New KeyEventArgs(Keys.Enter)})
+        Assert.Equal(sOther, F.txtCurVideoFolderPath.Text)
+    End Sub
 End Class

@@ -24,7 +24,30 @@ Public Class ProcessVideosTests
     End Sub
 
     <Fact>
-    Public Sub EnterStudyParms_Save_WritesTheFieldsAndImageIntoTheChosenTemplate()
+    Public Sub SelectVideos_LabelEditMakesAFolderInTheSelectedOne_PlaceholderListsNothing()
+        File.WriteAllText(gsVideoFolder & "a.mp4", "")
+        SP.OrigVideoFileFullPath = SYS.LocalVideoFilePath
+        Dim F As New frmSelectVideos
+        F.Show()
+        Assert.True(WaitFor(Function() F.lblStatus.Text = "Click on each video you want included."))
+        Dim Root = F.TreeView1.SelectedNode
+        Root.BeginEdit()
+        F.TreeView1.Controls.OfType(Of TextBox).Single().Text = "Study 7"
+        Root.EndEdit(False)
+        Dim sNew = fnCheckForTrailingSlash(gsVideoFolder & "Study 7")
+        Assert.True(Directory.Exists(sNew))
+        Assert.Equal(sNew, SP.OrigVideoFileFullPath)
+        Assert.Equal(sNew, SP.ComputerVideoFileFullPath(SP.CameraNum))
+        Assert.Equal(0, F.vaSelectVideos_Sheet1.RowCount)
+        Assert.Equal(fnStripTrailingSlash(gsVideoFolder), Root.Text)
+
+        ' The placeholder of a folder that could not be read.
+        F.TreeView1.SelectedNode = Root.Nodes.Add("Access Denied")
+        Assert.Equal(sNew, SP.OrigVideoFileFullPath)
+    End Sub
+
+    ''' <summary>The study screen for camera 1 of 1 in the video folder, order number A1 entered.</summary>
+    Private Function fnOpenEnterStudyParms() As frmEnterStudyParms
         SP.CameraNum = 1
         SP.NumCameras = 1
         SP.ComputerVideoFileFullPath(1) = SYS.LocalVideoFilePath
@@ -32,6 +55,12 @@ Public Class ProcessVideosTests
         Dim F As New frmEnterStudyParms
         F.Show()
         F.txtOrderNumber.Text = "A1"
+        Return F
+    End Function
+
+    <Fact>
+    Public Sub EnterStudyParms_Save_WritesTheFieldsAndImageIntoTheChosenTemplate()
+        Dim F = fnOpenEnterStudyParms()
         F.txtIntersectionName.Text = "Main at 1st"
         F.txtCity.Text = "Rivertown"
         F.txtState.Text = "FL"
@@ -43,7 +72,12 @@ Public Class ProcessVideosTests
         F.mtxtStartTime.Text = "070000"
         F.mtxtEndDate.Text = "12162026"
         F.mtxtEndTime.Text = "160000"
+        Assert.Equal(Color.LightGreen, F.btnSave.BackColor)
+        F.txtOrderNumber.Text = ""
+        Assert.Equal(Color.LightPink, F.btnSave.BackColor)
+        F.txtOrderNumber.Text = "A1"
         F.cmbClassCount.SelectedIndex = 1
+        F.btnSave.PerformClick()
         F.btnSave.PerformClick()
 
         Assert.Equal("Click 'Select More Videos' or 'Compress Videos' next.", F.lblStatus.Text)
@@ -57,6 +91,17 @@ Public Class ProcessVideosTests
             Assert.Equal(1, Wb.GetAllPictures().Count)
         End Using
         Assert.True(F.btnCompressVideos.Visible)
+        Assert.False(Directory.Exists(gsVideoFolder & Path.Combine("A1", "Main at 1st", "A1")))
+    End Sub
+
+    <Fact>
+    Public Sub EnterStudyParms_Save_WithoutTheTemplate_SaysSoAndWritesNothing()
+        File.Delete(fnLocalPath("C:\Users\Public\Documents\COUNTcam\2_Class_Template.xls"))
+        Dim F = fnOpenEnterStudyParms()
+        F.txtIntersectionName.Text = "Main"
+        Assert.True(ClickAndCatch(F.btnSave, "MessageBoxForm"))
+        Assert.False(Directory.Exists(gsVideoFolder & "A1"))
+        Assert.False(F.btnCompressVideos.Visible)
     End Sub
 
     <Fact>
@@ -64,6 +109,8 @@ Public Class ProcessVideosTests
         Dim F As New frmProcessVideosOnCameras
         F.Show()
         Assert.True(WaitFor(Function() F.lblStatus.Text.StartsWith("Plug one or more cameras")))
+        ' As left by an earlier listing of a camera that is now unplugged.
+        F.frCamera1.Visible = True
         F.btnListCameras.PerformClick()
         Assert.Equal(0, SP.NumCameras)
         Assert.False(F.frCamera1.Visible)

@@ -17,6 +17,25 @@ Public Class StartTests
         Assert.Equal("Click one of the buttons to process your videos or run a utility.", F.lblStatus.Text)
     End Sub
 
+    <Fact>
+    Public Sub VlcInProgramFiles_On32BitSystem_IsFound()
+        gbOSIs64Bit = False
+        Dim bAsked As Boolean
+        Dim T As New Timer With {.Interval = 100}
+        AddHandler T.Tick, Sub()
+                               For Each M In Application.OpenForms.Cast(Of Form).Where(Function(x) x.GetType().Name = "MessageBoxForm" AndAlso x.Visible).ToList()
+                                   bAsked = True
+                                   M.Close()
+                               Next
+                           End Sub
+        T.Start()
+        Dim F As New frmStartup
+        F.Show()
+        Assert.True(WaitFor(Function() F.lblStatus.Text = "Click one of the buttons to process your videos or run a utility."))
+        T.Stop()
+        Assert.False(bAsked)
+    End Sub
+
     ''' <summary>
     ''' As the program joins them: Exit on the modal Trim Video screen closes it and opens Startup
     ''' Options, whose Process Videos on Cameras closes it and opens the camera screen. Each stays shown.

@@ -29,6 +29,65 @@ Public Class TrimVideoTests
     End Sub
 
     <Fact>
+    Public Sub Trim_ExitDuringTheTrim_StopsItBeforeLeaving()
+        Dim F = fnOpenOnVideo()
+        Dim bClicked, bStartupShown, bTrimOverAtStartup As Boolean
+        Dim Startup As frmStartup = Nothing
+        Dim T As New Timer With {.Interval = 1}
+        AddHandler T.Tick, Sub()
+                               If Not bClicked AndAlso F.Cursor = Cursors.WaitCursor Then
+                                   bClicked = True
+                                   ClickAndCatch(F.btnExit, "frmStartup", Sub(S)
+                                                                             bStartupShown = True
+                                                                             bTrimOverAtStartup = F.Cursor <> Cursors.WaitCursor
+                                                                         End Sub)
+                               End If
+                               If Startup IsNot Nothing Then Exit Sub
+                               Startup = Application.OpenForms.OfType(Of frmStartup).FirstOrDefault(Function(x) x.Visible AndAlso x.Text.Contains("[Ver "))
+                               If Startup Is Nothing Then Exit Sub
+                               If Not bStartupShown Then bTrimOverAtStartup = F.Cursor <> Cursors.WaitCursor
+                               bStartupShown = True
+                               Startup.Close()
+                           End Sub
+        T.Start()
+        F.btnTrim.PerformClick()
+        T.Stop()
+        Startup.Dispose()
+        Assert.True(bClicked)
+        Assert.True(bStartupShown)
+        Assert.True(bTrimOverAtStartup)
+        Assert.True(F.IsDisposed)
+    End Sub
+
+    <Fact>
+    Public Sub TreeLabelEdit_MakesAFolderInTheSelectedOne_CancelKeepsTheName()
+        Directory.CreateDirectory(gsVideoFolder & "Day1")
+        Dim F As New frmTrimVideo
+        F.Show()
+        Assert.True(WaitFor(Function() F.TreeView1.Nodes.Count = 1 AndAlso F.TreeView1.Nodes(0).Nodes.Count = 1))
+        Dim Day1 = F.TreeView1.Nodes(0).Nodes(0)
+        F.TreeView1.SelectedNode = Day1
+        Day1.BeginEdit()
+        ' Escape in the edit box cancels the edit.
+        GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(F.TreeView1.Controls.OfType(Of TextBox).Single(), {New KeyEventArgs(Keys.Escape)})
+        Assert.Equal("Day1", Day1.Text)
+        Assert.Empty(Day1.Nodes)
+        Assert.Equal(gsVideoFolder & "Day1" & Path.DirectorySeparatorChar, SP.OrigVideoFileFullPath)
+
+        Day1.BeginEdit()
+        F.TreeView1.Controls.OfType(Of TextBox).Single().Text = "Study 7"
+        Day1.EndEdit(False)
+        Dim sNew = gsVideoFolder & Path.Combine("Day1", "Study 7")
+        Assert.True(Directory.Exists(sNew))
+        Assert.Equal(sNew & Path.DirectorySeparatorChar, SP.OrigVideoFileFullPath)
+        Assert.Equal("Day1", Day1.Text)
+
+        ' The placeholder of a folder that could not be read.
+        F.TreeView1.SelectedNode = Day1.Nodes.Add("Access Denied")
+        Assert.Equal(sNew & Path.DirectorySeparatorChar, SP.OrigVideoFileFullPath)
+    End Sub
+
+    <Fact>
     Public Sub Trim_EndBeforeStart_SaysSoAndWritesNothing()
         Dim F = fnOpenOnVideo()
         F.mtxtTrimmedVidStartTime.Text = "070006"
