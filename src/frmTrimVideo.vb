@@ -67,7 +67,7 @@ Public Class frmTrimVideo
             Dim childDirectoryArr As String() = System.IO.Directory.GetDirectories(dir)
             If childDirectoryArr.Length <> 0 Then
                 Dim childNode As TreeNode = Nothing
-                Dim childNodeName As [String] = [String].Empty
+                Dim childNodeName As String = String.Empty
                 For Each childDirectory In childDirectoryArr
                     childNodeName = System.IO.Path.GetFileName(childDirectory)
                     childNode = parentNode.Nodes.Add(childNodeName)
@@ -82,7 +82,7 @@ Public Class frmTrimVideo
                     PopulateTreeView(childDirectory, childNode)
                 Next
             End If
-        Catch UnauthorizedAccessException As UnauthorizedAccessException
+        Catch UAEx As UnauthorizedAccessException
             parentNode.Nodes.Add("Access Denied")
         End Try
     End Sub
@@ -117,9 +117,9 @@ Public Class frmTrimVideo
         diaVideoStudyPath.SelectedPath = fnLocalPath("C:\")
         If diaVideoStudyPath.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
             Dim sNewTopOfTreeFolder As String = diaVideoStudyPath.SelectedPath
-            Dim sLen As Short = Len(sNewTopOfTreeFolder)
+            Dim iLen As Short = Len(sNewTopOfTreeFolder)
             ' Adds a trailing separator; LoadTree strips it again for the root node text.
-            If Mid(sNewTopOfTreeFolder, sLen, 1) <> IO.Path.DirectorySeparatorChar Then sNewTopOfTreeFolder = sNewTopOfTreeFolder & IO.Path.DirectorySeparatorChar
+            If Mid(sNewTopOfTreeFolder, iLen, 1) <> IO.Path.DirectorySeparatorChar Then sNewTopOfTreeFolder = sNewTopOfTreeFolder & IO.Path.DirectorySeparatorChar
             gsCurTopOfTreeFolder = sNewTopOfTreeFolder
             LoadTree()
         End If
@@ -132,7 +132,7 @@ Public Class frmTrimVideo
     Private Sub LoadCOUNTcamVideosToGrid()
         Dim VIDCell As FarPoint.Win.Spread.Cell
         Dim VIDrow As Short
-        Dim Colrow As Short
+        Dim VIDcol As Short
         Dim sRowText As String = ""
         Dim sFileToTrim As String = ""
         Dim sOrigVideoPath As String
@@ -157,11 +157,11 @@ Public Class frmTrimVideo
             lSize = fi.Length
             ' VIDrow counts from 1, so cells are written at VIDrow - 1.
             VIDrow = VIDrow + 1
-            Colrow = 0
-            VIDCell = currentSheet.Cells(VIDrow - 1, Colrow)
+            VIDcol = 0
+            VIDCell = currentSheet.Cells(VIDrow - 1, VIDcol)
             VIDCell.Text = fi.Name
-            Colrow = 1
-            VIDCell = currentSheet.Cells(VIDrow - 1, Colrow)
+            VIDcol = 1
+            VIDCell = currentSheet.Cells(VIDrow - 1, VIDcol)
             ' Size in decimal megabytes, rounded down: 2,999,999 bytes shows 2.
             VIDCell.Text = Int(fi.Length / 1000000)
         Next
@@ -474,7 +474,7 @@ Public Class frmTrimVideo
             Me.Cursor = Cursors.WaitCursor
             Dim process As New Process
             process.StartInfo.FileName = fnLocalPath(sDirectoryPath & "\ffmpeg.exe")
-            process.StartInfo.Arguments = (GeneratedVidCmdStr)
+            process.StartInfo.Arguments = GeneratedVidCmdStr
             ' UseShellExecute must be False for RedirectStandardError to work. Only a logged trim
             ' reads FFmpeg's messages; unread, a redirected stream would fill and stall FFmpeg.
             process.StartInfo.UseShellExecute = False
@@ -612,13 +612,13 @@ Public Class frmTrimVideo
     Private Function fnSelectedVideo() As String
         Dim VIDCell As FarPoint.Win.Spread.Cell
         Dim VIDrow As Short
-        Dim Colrow As Short
+        Dim VIDcol As Short
         Dim ds As FarPoint.Win.Spread.SheetView
 
         ds = vaSelectVideos.ActiveSheet
         VIDrow = gSelectedRow
-        Colrow = 0
-        VIDCell = ds.Cells(VIDrow, Colrow)
+        VIDcol = 0
+        VIDCell = ds.Cells(VIDrow, VIDcol)
         SP.FileToTrim = VIDCell.Text
 
         Return SP.OrigVideoFileFullPath & SP.FileToTrim
@@ -741,10 +741,10 @@ Public Class frmTrimVideo
         If gbDisableEvents = True Then Exit Sub
         ' Label is Nothing when the edit is cancelled or the text is left unchanged.
         If e.Label Is Nothing Then Exit Sub
-        Dim sValveName As String
-        sValveName = SP.OrigVideoFileFullPath & e.Label
-        FileIO.FileSystem.CreateDirectory(sValveName)
-        SP.OrigVideoFileFullPath = sValveName
+        Dim sNewFolderName As String
+        sNewFolderName = SP.OrigVideoFileFullPath & e.Label
+        FileIO.FileSystem.CreateDirectory(sNewFolderName)
+        SP.OrigVideoFileFullPath = sNewFolderName
         txtCurVideoFolderPath.Text = SP.OrigVideoFileFullPath
         Dim tmpNode As TreeNode = e.Node.Nodes.Add(e.Label)
         e.CancelEdit = True
