@@ -2,7 +2,7 @@ Public Class frmEnterStudyParms
     ' The camera's folder as the screen came in with it; each Save makes the study folder below it.
     Private gsStudyBasePath As String
 
-    Private Sub frmUploadData_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub frmEnterStudyParms_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
         InitParms()
         LoadImageToPictureBox()
@@ -345,7 +345,7 @@ Public Class frmEnterStudyParms
 
     End Sub
 
-#Region "Triggers for any text changes" 'Mostly call CheckInfoComplete()
+#Region "Triggers for any text changes" 'Mostly call CheckIfInfoComplete()
 
     Private Sub vaStudyParameters_Change(sender As Object, e As FarPoint.Win.Spread.ChangeEventArgs)
         CheckIfInfoComplete()
@@ -366,18 +366,18 @@ Public Class frmEnterStudyParms
         CheckIfInfoComplete()
     End Sub
 
-    Private Sub txtStartDate_TextChanged(sender As Object, e As EventArgs) Handles mtxtStartDate.TextChanged
+    Private Sub mtxtStartDate_TextChanged(sender As Object, e As EventArgs) Handles mtxtStartDate.TextChanged
         CheckIfInfoComplete()
     End Sub
-    Private Sub txtStartTime_TextChanged(sender As Object, e As EventArgs) Handles mtxtStartTime.TextChanged
-        CheckIfInfoComplete()
-    End Sub
-
-    Private Sub txtEndDate_TextChanged(sender As Object, e As EventArgs) Handles mtxtEndDate.TextChanged
+    Private Sub mtxtStartTime_TextChanged(sender As Object, e As EventArgs) Handles mtxtStartTime.TextChanged
         CheckIfInfoComplete()
     End Sub
 
-    Private Sub txtEndTime_TextChanged(sender As Object, e As EventArgs) Handles mtxtEndTime.TextChanged
+    Private Sub mtxtEndDate_TextChanged(sender As Object, e As EventArgs) Handles mtxtEndDate.TextChanged
+        CheckIfInfoComplete()
+    End Sub
+
+    Private Sub mtxtEndTime_TextChanged(sender As Object, e As EventArgs) Handles mtxtEndTime.TextChanged
         CheckIfInfoComplete()
     End Sub
 

@@ -257,7 +257,7 @@ Public Class frmPreferences
     ''' <summary>
     ''' Cancel never touches SYS, so all edits made in the form are discarded.
     ''' </summary>
-    Private Sub btnExit_Click(sender As System.Object, e As System.EventArgs) Handles btnCancel.Click
+    Private Sub btnCancel_Click(sender As System.Object, e As System.EventArgs) Handles btnCancel.Click
         '//close form
         Me.Close()
         Me.Dispose()

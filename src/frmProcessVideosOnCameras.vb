@@ -367,7 +367,7 @@ Public Class frmProcessVideosOnCameras
         frmCompressVideo.ShowDialog()
     End Sub
 
-    Private Sub btnExit_Click_1(sender As Object, e As EventArgs) Handles btnExit.Click
+    Private Sub btnExit_Click(sender As Object, e As EventArgs) Handles btnExit.Click
         Me.Close()
         MyBase.Dispose()
         frmStartup.ShowDialog()

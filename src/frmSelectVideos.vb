@@ -12,7 +12,7 @@ Public Class frmSelectVideos
     Public gFontFilename As New System.Drawing.Font("Arial", 8.25, FontStyle.Bold)
     Public gTreeSelectedBackColor As Color = Color.FromArgb(51, 153, 255)
 
-    Private Sub frmMain_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub frmSelectVideos_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         txtCurVideoFolderPath.Text = fnStripTrailingSlash(SYS.LocalVideoFilePath)
         ShowStatusMessage(1)
         Timer1.Interval = 1000
