@@ -73,8 +73,8 @@ Private Sub LoadComputerVideoFileTree()
 
     ' The selected node always follows SYS.LocalVideoFilePath, while the grid below is loaded from
     ' the top-of-tree folder.
-    Dim theNoode As FOVTreeNode = fldrView1.GetNode(SYS.LocalVideoFilePath, True)
-    fldrView1.SelectedNode = theNoode
+    Dim theNode As FOVTreeNode = fldrView1.GetNode(SYS.LocalVideoFilePath, True)
+    fldrView1.SelectedNode = theNode
     fldrView1.Visible = True
 
     txtCurVideoFolderPath.Text = fldrView1.RootFolder
@@ -219,19 +219,18 @@ Private Sub UpdateVideoFileGrid(ByVal vaX As FarPoint.Win.Spread.SheetView, ByVa
                 Order By file.Name
                 Select file
 
-    Dim sh = vaX
-    sh.RowCount = files.Count
+    vaX.RowCount = files.Count
 
     'Load videos
     For Each fi In files
         fsize = fi.Length
         iRow = CShort(iRow + 1)
         iCol = 0
-        CurCell = sh.Cells(iRow - 1, iCol)
+        CurCell = vaX.Cells(iRow - 1, iCol)
         CurCell.Text = fi.Name
 
         iCol = 1
-        CurCell = sh.Cells(iRow - 1, iCol)
+        CurCell = vaX.Cells(iRow - 1, iCol)
         CurCell.Text = CType(Int(fi.Length / 1000000), String)
     Next
 End Sub
@@ -261,7 +260,7 @@ Private Sub MoveFiles(ByVal vaX As FarPoint.Win.Spread.SheetView, ByVal sCameraP
         Dim arr(rCount) As String
         Dim iRowMoved As Short = 0
         iCol = 0
-        For iRow = CShort(0) To CShort(.RowCount - 1) Step 1
+        For iRow = 0 To CShort(.RowCount - 1)
             If .IsAnyCellInRowSelected(iRow) Then
                 CurCell = .Cells(iRow, iCol)
                 sSelFile = CurCell.Text
@@ -275,7 +274,7 @@ Private Sub MoveFiles(ByVal vaX As FarPoint.Win.Spread.SheetView, ByVal sCameraP
                     ' Lets the status label repaint before the move blocks the UI thread.
                     Application.DoEvents()
                     FileIO.FileSystem.MoveFile(sVideoFileFullPath, sVideoFilePath)
-                    arr(CInt(iRowMoved)) = sSelFile
+                    arr(iRowMoved) = sSelFile
                     iRowMoved = CShort(iRowMoved + 1)
                 End If
             End If
@@ -284,7 +283,7 @@ Private Sub MoveFiles(ByVal vaX As FarPoint.Win.Spread.SheetView, ByVal sCameraP
         ' Rows are removed in a second pass, by name, so that removals do not shift the row
         ' indexes the first loop is still reading.
         For i = 0 To iRowMoved - 1
-            For iRow = CShort(0) To CShort(.RowCount - 1) Step 1
+            For iRow = 0 To CShort(.RowCount - 1)
                 CurCell = .Cells(iRow, iCol)
                 If CurCell.Text = arr(i) Then
                     .RemoveRows(iRow, 1)
@@ -319,7 +318,7 @@ Private Sub SelectAllVideos(ByVal CamNum As Short, ByVal bClear As Boolean)
     End Select
 
     With vaX
-        For iRow = CShort(0) To CShort(.RowCount - 1) Step 1
+        For iRow = 0 To CShort(.RowCount - 1)
             ' The bClear flag comes from the button's current state, so one button alternates
             ' between selecting and clearing.
             If bClear = True Then
@@ -429,12 +428,11 @@ Private Sub fldrView1_AfterLabelEdit(ByVal sender As Object, ByVal e As LogicNP.
 
     ' Label is Nothing when the edit is cancelled or the text is left unchanged.
     If e.Label Is Nothing Then Exit Sub
-    Dim tNewLabel = e.Label
     Dim sOldPath As String = SP.ComputerVideoFileFullPath(SP.CameraNum)
     Dim sOldPathNoBackSlash As String = fnStripTrailingSlash(sOldPath)
     Dim sOldParentPath As String = IO.Directory.GetParent(sOldPathNoBackSlash).FullName
     ' The renamed folder's path is rebuilt from the parent of the current path plus the new label.
-    Dim sNewPath As String = sOldParentPath & IO.Path.DirectorySeparatorChar & tNewLabel & IO.Path.DirectorySeparatorChar
+    Dim sNewPath As String = sOldParentPath & IO.Path.DirectorySeparatorChar & e.Label & IO.Path.DirectorySeparatorChar
     If (Not IO.Directory.Exists(sNewPath)) Then
         '--- COUNTcam is not going to create empty folders.
         '--- User must copy video files to folder created by user in File Manager. After that, user can name the new folder in COUNT
@@ -446,7 +444,7 @@ Private Sub fldrView1_AfterLabelEdit(ByVal sender As Object, ByVal e As LogicNP.
     fldrView1.RefreshTree()
     fldrView1.Update()
     fldrView1.Refresh()
-    Dim bOk As Boolean = fldrView1.SelectNode(fnStripTrailingSlash(sNewPath), False)
+    fldrView1.SelectNode(fnStripTrailingSlash(sNewPath), False)
     LoadCOUNTcamVideosToGrid()
 
 End Sub

@@ -8,13 +8,13 @@ Public Class frmProcessVideosOnCameras
 
     Private Sub frmProcessVideosOnCameras_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Dim XS As Screen = Screen.PrimaryScreen
-        Dim ScreenWidth As Integer = CInt(XS.Bounds.Width)
-        Dim ScreenHeight As Integer = CInt(XS.Bounds.Height)
+        Dim ScreenWidth As Integer = XS.Bounds.Width
+        Dim ScreenHeight As Integer = XS.Bounds.Height
 
         ' Centres the form on the primary screen. For example, a 1920-pixel screen and a
         ' 1200-pixel form give X = 360.
-        Dim X As Integer = CInt((ScreenWidth - Width) / 2)
-        Dim Y As Integer = CInt((ScreenHeight - Height) / 2)
+        Dim X As Integer = (ScreenWidth - Width) / 2
+        Dim Y As Integer = (ScreenHeight - Height) / 2
 
         Show()
         ' Pumps the quit message that the form closed before this one left, so this modal form stays.
@@ -96,14 +96,14 @@ Public Class frmProcessVideosOnCameras
                     If CN <= 4 AndAlso System.IO.Directory.Exists(fnLocalPath(drive.Name & "\DV\Movie\")) Then
                         SP.CameraVolumeLabel(CN) = drive.Name & drive.VolumeLabel
                         SP.CameraFullPath(CN) = fnLocalPath(drive.Name & "\DV\Movie\")
-                        CN = CShort(CN + 1)
+                        CN = CN + 1
                     End If
                 End If
             End If
         Next
 
         ' CN is one past the last camera found, so NumCameras is zero when no drive matches.
-        SP.NumCameras = CShort(CN - 1)
+        SP.NumCameras = CN - 1
 
         If SP.NumCameras > 0 Then lblCamera1.Text = SP.CameraVolumeLabel(1)
         If SP.NumCameras > 1 Then lblCamera2.Text = SP.CameraVolumeLabel(2)
@@ -162,7 +162,7 @@ Public Class frmProcessVideosOnCameras
 
             For Each F In FilesToCompress
                 ThisFileLength = F.Length
-                NumFiles = CShort(NumFiles + 1)
+                NumFiles = NumFiles + 1
                 C = 0
 
                 CellX = .Cells(NumFiles - 1, C)
@@ -172,7 +172,7 @@ Public Class frmProcessVideosOnCameras
                 CellX = .Cells(NumFiles - 1, C)
                 ' Sizes are decimal megabytes, truncated. For example, 1,999,999 bytes shows as
                 ' "1".
-                CellX.Text = CStr(Int(F.Length / 1000000))
+                CellX.Text = Int(F.Length / 1000000)
             Next
         End With
     End Sub
@@ -238,7 +238,7 @@ Public Class frmProcessVideosOnCameras
         With SV
             C = 0
             ' With zero rows the body never runs, so Next keeps its current visibility.
-            For R = 0 To CShort(.RowCount - 1)
+            For R = 0 To .RowCount - 1
                 If bClear = True Then
                     .ClearSelection()
                     btnNext.Visible = False
@@ -308,7 +308,7 @@ Public Class frmProcessVideosOnCameras
             ' The form is closed and disposed before the next screen opens modally. This handler
             ' stays blocked in ShowDialog until that screen closes.
             Me.Close()
-            MyBase.Dispose()
+            Me.Dispose()
             frmSelectVideos.ShowDialog()
         End If
     End Sub
@@ -324,7 +324,7 @@ Public Class frmProcessVideosOnCameras
             SP.OrigVideoFileFullPath = SP.CameraFullPath(SP.CameraNum)
             SP.CameraDataProcessed(2) = True
             Me.Close()
-            MyBase.Dispose()
+            Me.Dispose()
             frmSelectVideos.ShowDialog()
         End If
     End Sub
@@ -340,7 +340,7 @@ Public Class frmProcessVideosOnCameras
             SP.OrigVideoFileFullPath = SP.CameraFullPath(SP.CameraNum)
             SP.CameraDataProcessed(3) = True
             Me.Close()
-            MyBase.Dispose()
+            Me.Dispose()
             frmSelectVideos.ShowDialog()
         End If
     End Sub
@@ -356,20 +356,20 @@ Public Class frmProcessVideosOnCameras
             SP.OrigVideoFileFullPath = SP.CameraFullPath(SP.CameraNum)
             SP.CameraDataProcessed(4) = True
             Me.Close()
-            MyBase.Dispose()
+            Me.Dispose()
             frmSelectVideos.ShowDialog()
         End If
     End Sub
 
     Private Sub btnNext_Click(sender As Object, e As EventArgs) Handles btnNext.Click
         Me.Close()
-        MyBase.Dispose()
+        Me.Dispose()
         frmCompressVideo.ShowDialog()
     End Sub
 
     Private Sub btnExit_Click(sender As Object, e As EventArgs) Handles btnExit.Click
         Me.Close()
-        MyBase.Dispose()
+        Me.Dispose()
         frmStartup.ShowDialog()
     End Sub
 
