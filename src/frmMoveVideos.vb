@@ -87,7 +87,6 @@ Private Sub LoadCOUNTcamVideosToGrid()
     Dim iRow As Short
     Dim iCol As Short
     Dim sVideoPath As String = ""
-    Dim fsize As Long
     Dim CurCell As Cell
     sVideoPath = SP.ComputerVideoFileFullPath(SP.CameraNum)
 
@@ -113,7 +112,6 @@ Private Sub LoadCOUNTcamVideosToGrid()
 
         'Load videos
         For Each fi In files
-            fsize = fi.Length
             ' iRow starts at 0 and is incremented before use, hence the iRow - 1 indexes below.
             iRow = CShort(iRow + 1)
             iCol = 0
@@ -205,7 +203,6 @@ End Sub
 Private Sub UpdateVideoFileGrid(ByVal vaX As FarPoint.Win.Spread.SheetView, ByVal sVideoPath As String)
     Dim iRow As Short
     Dim iCol As Short
-    Dim fsize As Long
     Dim CurCell As Cell
 
     Dim di As New IO.DirectoryInfo(sVideoPath)
@@ -223,7 +220,6 @@ Private Sub UpdateVideoFileGrid(ByVal vaX As FarPoint.Win.Spread.SheetView, ByVa
 
     'Load videos
     For Each fi In files
-        fsize = fi.Length
         iRow = CShort(iRow + 1)
         iCol = 0
         CurCell = vaX.Cells(iRow - 1, iCol)

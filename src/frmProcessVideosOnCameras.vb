@@ -139,11 +139,6 @@ Public Class frmProcessVideosOnCameras
     Private Sub UpdateVideoFileGrid(vaX As SheetView, sVideoPath As String)
         Dim CellX As Cell
         Dim NumFiles, C As Short
-        Dim sText, sPath As String
-        Dim ThisFileLength As Long
-
-        sText = ""
-        sPath = ""
 
         Dim Dir As New IO.DirectoryInfo(sVideoPath)
         ' The extension match is exact, so only these four spellings are listed; ".Mp4" is
@@ -161,7 +156,6 @@ Public Class frmProcessVideosOnCameras
             NumFiles = 0
 
             For Each F In FilesToCompress
-                ThisFileLength = F.Length
                 NumFiles = NumFiles + 1
                 C = 0
 

@@ -67,9 +67,7 @@ Public Class frmSelectVideos
         Dim i As Int16
         Dim iCol As Int16
         Dim Cell As Cell
-        Dim CurrentFolder As String = ""
         Dim curFolderName As String = ""
-        Dim fileSize As Long
 
         'read files in COUNTcam2 directory
 
@@ -84,7 +82,6 @@ Public Class frmSelectVideos
             .RowCount = Fs.Count
             i = 0
             For Each presentFile In Fs
-                fileSize = presentFile.Length
                 i += 1
                 iCol = 0
                 Cell = .Cells(i - 1, iCol)
@@ -149,10 +146,8 @@ Public Class frmSelectVideos
     End Sub
 
     Private Sub UpdateTree(NewNode As TreeNode)
-        Dim NewText As String = ""
         Dim NewFullPath As String = ""
 
-        NewText = NewNode.Text
         If IsNothing(gLastNode) Then
         Else
             gLastNode.BackColor = Color.LightYellow

@@ -92,10 +92,8 @@ Public Class frmTrimVideo
     ''' SP.OrigVideoFileFullPath at its folder with a trailing slash. NewNode must not be Nothing.
     ''' </summary>
     Private Sub UpdateTree(ByVal NewNode As TreeNode)
-        Dim sStudyNum As String = ""
         Dim sStudyFullPath As String = ""
 
-        sStudyNum = NewNode.Text
         If IsNothing(gLastNode) Then
         Else
             ' The previous node gets LightYellow, not its original white background.
@@ -133,8 +131,6 @@ Public Class frmTrimVideo
         Dim VIDCell As FarPoint.Win.Spread.Cell
         Dim VIDrow As Short
         Dim VIDcol As Short
-        Dim sRowText As String = ""
-        Dim sFileToTrim As String = ""
         Dim sOrigVideoPath As String
 
         sOrigVideoPath = SP.OrigVideoFileFullPath
@@ -152,9 +148,7 @@ Public Class frmTrimVideo
         Dim currentSheet As FarPoint.Win.Spread.SheetView = vaSelectVideos.ActiveSheet
         currentSheet.RowCount = query.Count
         Dim fi As FileInfo
-        Dim lSize As Long
         For Each fi In query
-            lSize = fi.Length
             ' VIDrow counts from 1, so cells are written at VIDrow - 1.
             VIDrow = VIDrow + 1
             VIDcol = 0
