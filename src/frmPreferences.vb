@@ -200,7 +200,7 @@ Public Class frmPreferences
     '****************************************************************************************
     Private Sub ChangeTopOfTreeFolder()
 
-        Dim sTemp As String
+        Dim sNewTopOfTreeFolder As String
 
         '//set current treeview path as default path
         diaFolder.SelectedPath = txtLocalVideoFilesPath.Text
@@ -209,19 +209,19 @@ Public Class frmPreferences
         If (diaFolder.ShowDialog = System.Windows.Forms.DialogResult.OK) Then
 
             '//set new Top Of Tree directory
-            sTemp = diaFolder.SelectedPath
+            sNewTopOfTreeFolder = diaFolder.SelectedPath
 
             '//add trailing backslash if needed
-            Dim iLen As Int16 = Len(sTemp)
+            Dim iLen As Int16 = Len(sNewTopOfTreeFolder)
             ' Mid reads the last character, so "C:\Videos" becomes "C:\Videos\" while a root such
             ' as "C:\" is left as is.
-            If Microsoft.VisualBasic.Mid(sTemp, iLen, 1) <> IO.Path.DirectorySeparatorChar Then
-                sTemp = sTemp & IO.Path.DirectorySeparatorChar
+            If Microsoft.VisualBasic.Mid(sNewTopOfTreeFolder, iLen, 1) <> IO.Path.DirectorySeparatorChar Then
+                sNewTopOfTreeFolder = sNewTopOfTreeFolder & IO.Path.DirectorySeparatorChar
 
             End If
 
             '//remove previous path and add new new Top Of Tree folder to folder list
-            txtLocalVideoFilesPath.Text = sTemp
+            txtLocalVideoFilesPath.Text = sNewTopOfTreeFolder
 
         End If
 

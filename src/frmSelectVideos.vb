@@ -187,28 +187,28 @@ Public Class frmSelectVideos
         SP.NumVideosLastSelected = 0
         SP.NumVideosToCompress(CamNum) = 0
 
-        Dim Temp As Int16 = 0
-        ' The lists are 1-based: Temp is incremented before each write, so index 0 stays empty and
-        ' the first selected video is at 1.
-        ReDim SP.OrigVideoList(Temp)
+        Dim iVideoNum As Int16 = 0
+        ' The lists are 1-based: iVideoNum is incremented before each write, so index 0 stays empty
+        ' and the first selected video is at 1.
+        ReDim SP.OrigVideoList(iVideoNum)
         With vaSelectVideos.ActiveSheet
             For iRow = 0 To .RowCount - 1
                 ' Selection is by whole rows, so any selected cell means the row's video is
                 ' chosen.
                 If .IsAnyCellInRowSelected(iRow) Then
-                    Temp += 1
+                    iVideoNum += 1
                     SP.CurSelectedVideoNum += 1
                     SP.NumVideosToCompress(CamNum) += 1  'increment number of videos to compress
                     SP.NumVideosLastSelected += 1
-                    ReDim Preserve SP.OrigVideoList(Temp)
-                    ReDim Preserve SP.OrigVideoLength(Temp)
+                    ReDim Preserve SP.OrigVideoList(iVideoNum)
+                    ReDim Preserve SP.OrigVideoLength(iVideoNum)
                     iCol = 0
                     Cell = .Cells(iRow, iCol)
-                    SP.OrigVideoList(Temp) = Cell.Text
+                    SP.OrigVideoList(iVideoNum) = Cell.Text
                     SP.VideosToCompressPath(SP.NumVideosToCompress(CamNum), CamNum) = SP.OrigVideoFileFullPath & Cell.Text
                     iCol = 1
                     Cell = .Cells(iRow, iCol)
-                    SP.OrigVideoLength(Temp) = Cell.Text
+                    SP.OrigVideoLength(iVideoNum) = Cell.Text
                     SP.VideosToCompressLength(SP.NumVideosToCompress(CamNum), CamNum) = Cell.Text
                 End If
             Next

@@ -170,10 +170,10 @@ Public Class frmTrimVideo
         ' EndVideo empties the playlist, so the file added below is item 0 for StartVideo(0).
         EndVideo() ' Stop so media is loaded and ready to play
         Dim CurVideoFile = fnSelectedVideo()
-        Dim tmp As String = AxVLC.VersionInfo
+        Dim sVLCVersion As String = AxVLC.VersionInfo
         Dim URL As String
         Dim ItemNum As Integer
-        If Val(Mid(tmp, 1, 1)) > 1 Then
+        If Val(Mid(sVLCVersion, 1, 1)) > 1 Then
             'Code for v2+ control
             URL = "file:///" + CurVideoFile
             ItemNum = AxVLC.playlist.add(URL) 'Add this file to the playlist
@@ -294,10 +294,10 @@ Public Class frmTrimVideo
         ' Spins on the UI thread until the playlist reports zero items. There is no timeout or
         ' message pumping.
         AxVLC.playlist.items.clear()
-        Dim tmp As Short
+        Dim iNumItems As Short
         Do
-            tmp = AxVLC.playlist.items.count
-        Loop While tmp <> 0
+            iNumItems = AxVLC.playlist.items.count
+        Loop While iNumItems <> 0
     End Sub
 
     '***********************************************************
@@ -481,9 +481,9 @@ Public Class frmTrimVideo
             ' Logging is switched on by clicking lblStatus, which turns salmon while it is on.
             If gbLogOutput Then
                 sDebugLogFile = Path.GetDirectoryName(VideoOutputPath) & IO.Path.DirectorySeparatorChar
-                Dim sTmp As String = Path.GetFileName(VideoOutputPath)
-                sTmp = fnFileName(sTmp) & ".log"
-                sDebugLogFile = sDebugLogFile & sTmp
+                Dim sLogFileName As String = Path.GetFileName(VideoOutputPath)
+                sLogFileName = fnFileName(sLogFileName) & ".log"
+                sDebugLogFile = sDebugLogFile & sLogFileName
                 If File.Exists(sDebugLogFile) Then
                     File.Delete(sDebugLogFile)
                 End If

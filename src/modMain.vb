@@ -128,13 +128,13 @@ Module modMain
 
 
     Public Sub CheckScreenResolution()
-        Dim iWidth As Integer, iHight As Integer
+        Dim iWidth As Integer, iHeight As Integer
 
         iWidth = Screen.PrimaryScreen.Bounds.Width
         gScreenWidthResolution = iWidth
 
-        iHight = Screen.PrimaryScreen.Bounds.Height
-        gScreenHeightResolution = iHight
+        iHeight = Screen.PrimaryScreen.Bounds.Height
+        gScreenHeightResolution = iHeight
 
 
         Dim scr As Screen() = Screen.AllScreens
