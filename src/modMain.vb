@@ -158,30 +158,25 @@ Module modMain
             sPath = fnLocalPath("C:\Users\Public\Documents\COUNTcam\COUNTcam.bin")
             ' Using closes the file also when a line fails, so the defaults below can replace it.
             Using fs As New FileStream(sPath, FileMode.Open), sr As New StreamReader(fs)
-            ' Values are read one per line in exactly the order SaveSystemSettings writes them;
-            ' adding or moving a field means changing both routines together.
-            SYS.TopOfTreePath = sr.ReadLine()
-            SYS.LocalVideoFilePath = sr.ReadLine()
-            SYS.StartLatitude = CDbl(sr.ReadLine())
-            SYS.StartLongitude = CDbl(sr.ReadLine())
-            SYS.StartZoom = CSng(sr.ReadLine())
-            SYS.AccountID = sr.ReadLine()
-            SYS.AverageCompressionRate = sr.ReadLine()
-            ' Booleans are stored as the text True or False and converted back implicitly.
-            SYS.DeleteOrigVideos = sr.ReadLine()
-            SYS.DeleteCompressedVideos = sr.ReadLine()
-            SYS.CreateSubFolderForEachStudy = sr.ReadLine()
-            SYS.UploadFilesToDropbox = sr.ReadLine()
-            SYS.UseHardwareAcceleration = sr.ReadLine()
-            SYS.FFMPEG_CRF_Value = CShort(sr.ReadLine())
-            SYS.FFMPEG_CQ_Value = CShort(sr.ReadLine())
-            SYS.DropboxAccessToken = sr.ReadLine()
-            SYS.DropboxChunkSize = sr.ReadLine()
-
-            sr.Close()
-            fs.Close()
-            sr.Dispose()
-            fs.Dispose()
+                ' Values are read one per line in exactly the order SaveSystemSettings writes them;
+                ' adding or moving a field means changing both routines together.
+                SYS.TopOfTreePath = sr.ReadLine()
+                SYS.LocalVideoFilePath = sr.ReadLine()
+                SYS.StartLatitude = CDbl(sr.ReadLine())
+                SYS.StartLongitude = CDbl(sr.ReadLine())
+                SYS.StartZoom = CSng(sr.ReadLine())
+                SYS.AccountID = sr.ReadLine()
+                SYS.AverageCompressionRate = sr.ReadLine()
+                ' Booleans are stored as the text True or False and converted back implicitly.
+                SYS.DeleteOrigVideos = sr.ReadLine()
+                SYS.DeleteCompressedVideos = sr.ReadLine()
+                SYS.CreateSubFolderForEachStudy = sr.ReadLine()
+                SYS.UploadFilesToDropbox = sr.ReadLine()
+                SYS.UseHardwareAcceleration = sr.ReadLine()
+                SYS.FFMPEG_CRF_Value = CShort(sr.ReadLine())
+                SYS.FFMPEG_CQ_Value = CShort(sr.ReadLine())
+                SYS.DropboxAccessToken = sr.ReadLine()
+                SYS.DropboxChunkSize = sr.ReadLine()
             End Using
         Catch
             '** file does not exist
